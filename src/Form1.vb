@@ -257,7 +257,7 @@ RIPROVA:
     ''' <summary>
     ''' Asks DOMANDA in an input box until the typed text equals Risposta, or until demo mode is on.
     ''' Input is uppercased and compared as text, so "07" does not match a Risposta of 7. Typing "C"
-    ''' at any prompt calls Application.Exit.
+    ''' at any prompt ends the program at once with End.
     ''' </summary>
     Public Sub CONTROLLO()
 
@@ -298,7 +298,7 @@ RIPROVA:
             TUARISPOSTA = TUARISPOSTA.ToUpper
 
             If TUARISPOSTA = "C" Then
-                Application.Exit()
+                End
             End If
 
             If TUARISPOSTA = "NO" Then
@@ -748,7 +748,7 @@ RIDCENTINAIAQUOTO:
             TUARISPOSTA = TUARISPOSTA.ToUpper
 
             If TUARISPOSTA = "C" Then
-                Application.Exit()
+                End
             End If
 
 
@@ -865,7 +865,7 @@ mulmul:
         TUARISPOSTA = (InputBox(DOMANDA, "per chiudere scrivi C", "Scrivi qui", (Me.Left + Me.Width / 2 + 100), Me.Top + Me.Height / 2 + 50))
 
         If TUARISPOSTA = "C" Then
-            Application.Exit()
+            End
         End If
         TextBox3.Text = DIVISORE
         TextBox4.Text = TUARISPOSTA
@@ -886,7 +886,7 @@ mulmul:
         TUARISPOSTA = TUARISPOSTA.ToUpper
 
         If TUARISPOSTA = "C" Then
-            Application.Exit()
+            End
         End If
 
 
