@@ -444,6 +444,7 @@ RIPROVA:
         lblAiuto2.Visible = False
 
         btnEsegua.Visible = True
+        btnPERSONALE.Visible = True
         lblAiuto.Visible = False
     End Sub
 
@@ -757,11 +758,12 @@ RIDCENTINAIAQUOTO:
 
             End If
 
-            ' With personal search on, every answer other than "S" runs personale first, including
-            ' "N". Any other text repeats the question.
+            ' With personal search on, every answer other than "S" runs personale, including "N";
+            ' personale asks for the quotient digit and writes it, so MULTIPLI ends there. Without
+            ' it, any text other than "S" or "N" repeats the question.
             If sceltapersonale = 1 Then
                 personale()
-
+                Exit Sub
             End If
             If TUARISPOSTA = "N" Then
                 GoTo mulmul

@@ -50,8 +50,8 @@ Friend NotInheritable Class Pupil
             Catch ex As Exception
                 failure = ex
             End Try
-            ' After a failure every loop is let out: demo mode on, "S" at MULTIPLI, a multiplier.
-            If failure IsNot Nothing Then reply = If(prompt.StartsWith("CONOSCI"), "S", If(prompt.StartsWith("VUOI"), "2", "PROVA"))
+            ' After a failure every loop is let out: "S" at MULTIPLI, a multiplier, else demo mode on.
+            If failure IsNot Nothing Then reply = If(input.Text.EndsWith("S oppure N"), "S", If(prompt.StartsWith("VUOI"), "2", "PROVA"))
             If reply Is Nothing Then
                 dialog.CancelButton.PerformClick()
             Else

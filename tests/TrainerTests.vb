@@ -171,4 +171,32 @@ Public Class TrainerTests
             Assert.Contains("GIUSTO", p.Seen.Skip(round))
         End Using
     End Sub
+
+    ''' <summary>
+    ''' After the question round the personal search can be chosen: at MULTIPLI it asks for a
+    ''' multiplier, shows the divisor, it and their product, then asks for the quotient digit.
+    ''' </summary>
+    <Fact>
+    Public Sub RicercaPersonale_LetsThePupilTryAMultiplier()
+        Using p As New Pupil()
+            p.Click("Button1")
+            p.Click("BtnAvvio")
+            p.Click("btnDomande")
+            p.Click("btnPERSONALE")
+            Assert.False(p.Box("btnPERSONALE").Visible)
+            Dim tried As New List(Of String)
+            p.Answer = Function(prompt)
+                           If prompt.StartsWith("CONOSCI") Then Return "N"
+                           If prompt.StartsWith("VUOI MOLTIPLICARE") Then Return "7"
+                           If prompt.StartsWith("Risultato di") Then tried.Add(String.Join(" ", From name In {"TextBox3", "TextBox4", "TextBox7"} Where p.Box(name).Visible Select p.Box(name).Text))
+                           Return p.RightAnswer(prompt)
+                       End Function
+            p.Click("btnEsegua")
+            Dim dividend = CInt(p.Box("TXTnumdiv").Text), divisor = CInt(p.Box("TxTDIVISORE").Text)
+            Assert.Equal(Enumerable.Repeat(divisor & " 7 " & divisor * 7, 3), tried)
+            Assert.Equal(CStr(dividend \ divisor), p.Box("TxtqUOTO").Text)
+            Assert.Equal("0", p.Box("TXTNUMRFINA").Text)
+            Assert.False(p.Box("TextBox7").Visible)
+        End Using
+    End Sub
 End Class
