@@ -47,7 +47,7 @@ Public Class TrainerTests
         Next
     End Sub
 
-    ''' <summary>Over several draws, so that the "0", "--" and "=" prefixes each come up.</summary>
+    ''' <summary>Over several draws, so that the "0", "--" and "=" prefixes are likely to come up.</summary>
     <Fact>
     Public Sub Avvio_ShowsTheWorkedSolution()
         For draw = 1 To 20
