@@ -863,11 +863,16 @@ mulmul:
         LblDomanda.Text = "Questa è la domanda: " & vbCrLf & "VUOI MOLTIPLICARE PER ?" & vbCrLf & "scrivi C per uscire"
         lblAiuto.Text = ""
 
-
+MOLTIPLICATORE:
         TUARISPOSTA = (InputBox(DOMANDA, "per chiudere scrivi C", "Scrivi qui", (Me.Left + Me.Width / 2 + 100), Me.Top + Me.Height / 2 + 50))
+
+        TUARISPOSTA = TUARISPOSTA.ToUpper
 
         If TUARISPOSTA = "C" Then
             End
+        End If
+        If Not IsNumeric(TUARISPOSTA) Then
+            GoTo MOLTIPLICATORE
         End If
         TextBox3.Text = DIVISORE
         TextBox4.Text = TUARISPOSTA
@@ -875,8 +880,7 @@ mulmul:
         DOMANDA = "Risultato di " & DIVISORE & " x " & TUARISPOSTA & " = ?"
         TextBox3.Text = DIVISORE
         TextBox4.Text = TUARISPOSTA
-        ' The typed multiplier is converted to a number for this product, so text that is not a
-        ' number raises an exception.
+        ' Text that is not a number was asked again above, so the multiplier converts to a number here.
         TextBox7.Text = TUARISPOSTA * DIVISORE
 
         LblDomanda.Text = "Questa è la domanda: " & vbCrLf & DOMANDA & vbCrLf & "scrivi C per uscire"

@@ -13,6 +13,7 @@ Friend NotInheritable Class Pupil
     Public Answer As Func(Of String, String) = AddressOf RightAnswer
     Private ReadOnly ticker As New Timer With {.Interval = 10}
     Private failure As Exception
+    Private ReadOnly dialogs As New HashSet(Of Form)
 
     Public Sub New()
         Form.Show()
@@ -36,6 +37,7 @@ Friend NotInheritable Class Pupil
 
     Private Sub Tick(sender As Object, e As EventArgs)
         For Each dialog In Application.OpenForms.OfType(Of Form)().Where(Function(f) f IsNot Form AndAlso f.Visible).ToList()
+            dialogs.Add(dialog)
             Dim input = dialog.Controls.OfType(Of TextBox)().FirstOrDefault()
             If input Is Nothing Then
                 Seen.Add(CStr(dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)))
@@ -93,6 +95,12 @@ Friend NotInheritable Class Pupil
 
     Public Sub Dispose() Implements IDisposable.Dispose
         ticker.Dispose()
+        ' Disposed here, while Form1 lives: mono's finalizer of a dialog would reach Form1's disposed fonts.
+        For Each dialog In dialogs
+            dialog.Dispose()
+        Next
         Form.Dispose()
+        ' Lets mono take the window off the display, where the ExitTests look for the program's.
+        Application.DoEvents()
     End Sub
 End Class

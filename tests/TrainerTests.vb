@@ -174,7 +174,8 @@ Public Class TrainerTests
 
     ''' <summary>
     ''' After the question round the personal search can be chosen: at MULTIPLI it asks for a
-    ''' multiplier, shows the divisor, it and their product, then asks for the quotient digit.
+    ''' multiplier, again while it is not a number, shows the divisor, it and their product, then
+    ''' asks for the quotient digit.
     ''' </summary>
     <Fact>
     Public Sub RicercaPersonale_LetsThePupilTryAMultiplier()
@@ -187,7 +188,7 @@ Public Class TrainerTests
             Dim tried As New List(Of String)
             p.Answer = Function(prompt)
                            If prompt.StartsWith("CONOSCI") Then Return "N"
-                           If prompt.StartsWith("VUOI MOLTIPLICARE") Then Return "7"
+                           If prompt.StartsWith("VUOI MOLTIPLICARE") Then Return If(p.Seen(p.Seen.Count - 2).StartsWith("VUOI"), "7", "x")
                            If prompt.StartsWith("Risultato di") Then tried.Add(String.Join(" ", From name In {"TextBox3", "TextBox4", "TextBox7"} Where p.Box(name).Visible Select p.Box(name).Text))
                            Return p.RightAnswer(prompt)
                        End Function
