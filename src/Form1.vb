@@ -139,7 +139,7 @@ RIDCENTINAIAQUOTO:
     Public Sub sceltaNum()
         ' r.Next(2, 10) yields 2..9, so every digit is at least 2. The retries always end, because
         ' at most two of the eight values are excluded.
-        Dim r As New Random
+        Static r As New Random
         Randomize()
 
 RIPROVA:
