@@ -164,7 +164,7 @@ RIPROVA:
     ''' Shows the whole worked division at once, then hands over to btnDomande for the question
     ''' round.
     ''' </summary>
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAvvio.Click
+    Private Sub BtnAvvio_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAvvio.Click
         If lavoro = 1 Then
             btnEsegua.Visible = True
 
@@ -811,7 +811,7 @@ mulmul:
 
     End Sub
 
-    Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LBT2.Click
+    Private Sub LBT2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LBT2.Click
 
     End Sub
     ''' <summary>
@@ -921,7 +921,7 @@ incognitamult:
         btnPERSONALE.Visible = False
     End Sub
 
-    Private Sub Label1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblDivisione.Click
+    Private Sub LblDivisione_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LblDivisione.Click
 
     End Sub
 
