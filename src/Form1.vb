@@ -6,7 +6,7 @@
 Public Class Form1
     Dim cifra As Integer
     Dim cifraCentinaiaMolt As Integer
-    Dim cifraDecinataMolt As Integer
+    Dim cifraDecinaMolt As Integer
     Dim divisione As Integer
     Dim CifraDIVISORE As Integer
     Dim cifraUnitaMolt As Integer
