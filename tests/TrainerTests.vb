@@ -1,5 +1,5 @@
 ''' <summary>
-''' The trainer's jobs as a pupil does them on the shown Form1, then the rules they rest on.
+''' What the trainer does, as a pupil uses it on the shown Form1, then the rules it rests on.
 ''' </summary>
 Public Class TrainerTests
 
